@@ -7,8 +7,7 @@ Public Module GlobalVariables
     ''' it wrote.
     ''' </summary>
     Friend Function SetIfChanged(Of T)(value As T, ByRef newValue As T) As Boolean
-        ' A Nothing value throws here because Equals is called on it.
-        If Not value.Equals(newValue) Then
+        If Not Object.Equals(value, newValue) Then
             newValue = value
             Return True
         Else
