@@ -6,9 +6,9 @@ Public Module GlobalVariables
     ''' Writes value into the ByRef argument only when Equals reports a difference; returns whether
     ''' it wrote.
     ''' </summary>
-    Friend Function SetIfChanged(Of T)(value As T, ByRef newValue As T) As Boolean
-        If Not Object.Equals(value, newValue) Then
-            newValue = value
+    Friend Function SetIfChanged(Of T)(value As T, ByRef field As T) As Boolean
+        If Not Object.Equals(value, field) Then
+            field = value
             Return True
         Else
             Return False
